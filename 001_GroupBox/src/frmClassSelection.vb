@@ -26,27 +26,27 @@ Public Class frmClassSelection
         str = ""
         If CheckBoxVB.Checked = True Then
             str &= CheckBoxVB.Text
-            str &= ""
+            str &= " "
         End If
 
         If CheckBoxws.Checked = True Then
             str &= CheckBoxws.Text
-            str &= ""
+            str &= " "
         End If
 
         If CheckBoxAplus.Checked = True Then
             str &= CheckBoxAplus.Text
-            str &= ""
+            str &= " "
         End If
 
         If CheckBoxNetworkPlus.Checked = True Then
             str &= CheckBoxNetworkPlus.Text
-            str &= ""
+            str &= " "
         End If
 
         If CheckBoxSecurityPlus.Checked = True Then
             str &= CheckBoxSecurityPlus.Text
-            str &= ""
+            str &= " "
         End If
 
         lblMessage.Text = "You have chosen the:   " & ChosenSemester & vbNewLine & "You have chosen the:   " & ChosenDays
