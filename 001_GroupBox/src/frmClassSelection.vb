@@ -5,7 +5,7 @@ Public Class frmClassSelection
     ''' </summary>
     Private ChosenSemester As String
     Private ChosenDays As String
-    Private str As String
+    Private ChosenCourses As String
 
     Private Sub btnSelect_Click(sender As Object, e As EventArgs) Handles btnSelect.Click
 
@@ -23,34 +23,34 @@ Public Class frmClassSelection
 
         ' Reset on each click so the list is rebuilt from the current checkboxes, in the order
         ' Visual Basic, Windows Server, A+, Networking+, Security+.
-        str = ""
+        ChosenCourses = ""
         If CheckBoxVB.Checked = True Then
-            str &= CheckBoxVB.Text
-            str &= " "
+            ChosenCourses &= CheckBoxVB.Text
+            ChosenCourses &= " "
         End If
 
         If CheckBoxws.Checked = True Then
-            str &= CheckBoxws.Text
-            str &= " "
+            ChosenCourses &= CheckBoxws.Text
+            ChosenCourses &= " "
         End If
 
         If CheckBoxAplus.Checked = True Then
-            str &= CheckBoxAplus.Text
-            str &= " "
+            ChosenCourses &= CheckBoxAplus.Text
+            ChosenCourses &= " "
         End If
 
         If CheckBoxNetworkPlus.Checked = True Then
-            str &= CheckBoxNetworkPlus.Text
-            str &= " "
+            ChosenCourses &= CheckBoxNetworkPlus.Text
+            ChosenCourses &= " "
         End If
 
         If CheckBoxSecurityPlus.Checked = True Then
-            str &= CheckBoxSecurityPlus.Text
-            str &= " "
+            ChosenCourses &= CheckBoxSecurityPlus.Text
+            ChosenCourses &= " "
         End If
 
         lblMessage.Text = "You have chosen the:   " & ChosenSemester & vbNewLine & "You have chosen the:   " & ChosenDays
-        LblClassMessage.Text = "Your Couses are :  " & vbNewLine & str
+        LblClassMessage.Text = "Your Couses are :  " & vbNewLine & ChosenCourses
 
     End Sub
 
